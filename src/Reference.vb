@@ -713,3 +713,221 @@ Public Class LpgLiqConsReturnType
         End Set
     End Property
 End Class
+
+''' <summary>
+''' Settlement data as a settlement query returns it, with its certificates and deductions.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.1"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://serviciosjava.afip.gob.ar/wslpg/")>  _
+Public Class LpgLiquidacionBaseType
+    
+    Private ptoEmisionField As Long
+    
+    Private nroOrdenField As Long
+    
+    Private totalPesoNetoField As Long
+    
+    Private precioOperacionField As Decimal
+    
+    Private codGradoField As String
+    
+    Private valGradoField As Decimal
+    
+    Private valGradoFieldSpecified As Boolean
+    
+    Private factorField As Decimal
+    
+    Private factorFieldSpecified As Boolean
+    
+    Private precioFleteTnField As Decimal
+    
+    Private datosAdicionalesField As String
+    
+    Private certificadosField() As LpgCertType
+    
+    Private deduccionesField() As LpgDeduccionType
+    
+    Private opcionalesField() As LpgCodigoDescripcionType
+    
+    <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+    Public Property ptoEmision() As Long
+        Get
+            Return Me.ptoEmisionField
+        End Get
+        Set
+            Me.ptoEmisionField = value
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+    Public Property nroOrden() As Long
+        Get
+            Return Me.nroOrdenField
+        End Get
+        Set
+            Me.nroOrdenField = value
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+    Public Property totalPesoNeto() As Long
+        Get
+            Return Me.totalPesoNetoField
+        End Get
+        Set
+            Me.totalPesoNetoField = value
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+    Public Property precioOperacion() As Decimal
+        Get
+            Return Me.precioOperacionField
+        End Get
+        Set
+            Me.precioOperacionField = value
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+    Public Property codGrado() As String
+        Get
+            Return Me.codGradoField
+        End Get
+        Set
+            Me.codGradoField = value
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+    Public Property valGrado() As Decimal
+        Get
+            Return Me.valGradoField
+        End Get
+        Set
+            Me.valGradoField = value
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+    Public Property valGradoSpecified() As Boolean
+        Get
+            Return Me.valGradoFieldSpecified
+        End Get
+        Set
+            Me.valGradoFieldSpecified = value
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+    Public Property factor() As Decimal
+        Get
+            Return Me.factorField
+        End Get
+        Set
+            Me.factorField = value
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+    Public Property factorSpecified() As Boolean
+        Get
+            Return Me.factorFieldSpecified
+        End Get
+        Set
+            Me.factorFieldSpecified = value
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+    Public Property precioFleteTn() As Decimal
+        Get
+            Return Me.precioFleteTnField
+        End Get
+        Set
+            Me.precioFleteTnField = value
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+    Public Property datosAdicionales() As String
+        Get
+            Return Me.datosAdicionalesField
+        End Get
+        Set
+            Me.datosAdicionalesField = value
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlArrayAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified),  _
+     System.Xml.Serialization.XmlArrayItemAttribute("certificado", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, IsNullable:=false)>  _
+    Public Property certificados() As LpgCertType()
+        Get
+            Return Me.certificadosField
+        End Get
+        Set
+            Me.certificadosField = value
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlArrayAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified),  _
+     System.Xml.Serialization.XmlArrayItemAttribute("deduccion", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, IsNullable:=false)>  _
+    Public Property deducciones() As LpgDeduccionType()
+        Get
+            Return Me.deduccionesField
+        End Get
+        Set
+            Me.deduccionesField = value
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlArrayAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified),  _
+     System.Xml.Serialization.XmlArrayItemAttribute("opcional", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, IsNullable:=false)>  _
+    Public Property opcionales() As LpgCodigoDescripcionType()
+        Get
+            Return Me.opcionalesField
+        End Get
+        Set
+            Me.opcionalesField = value
+        End Set
+    End Property
+End Class
+
+''' <summary>
+''' Authorization of a settlement: its coe and the withholdings with their amounts.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.1"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://serviciosjava.afip.gob.ar/wslpg/")>  _
+Public Class LpgLiquidacionRespType
+    
+    Private coeField As Long
+    
+    Private retencionesField() As LpgRetencionReturnType
+    
+    <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+    Public Property coe() As Long
+        Get
+            Return Me.coeField
+        End Get
+        Set
+            Me.coeField = value
+        End Set
+    End Property
+    
+    <System.Xml.Serialization.XmlArrayAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified),  _
+     System.Xml.Serialization.XmlArrayItemAttribute("retencion", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, IsNullable:=false)>  _
+    Public Property retenciones() As LpgRetencionReturnType()
+        Get
+            Return Me.retencionesField
+        End Get
+        Set
+            Me.retencionesField = value
+        End Set
+    End Property
+End Class
